@@ -24,12 +24,13 @@ Public Class Form1Tests
 
     <Test>
     Public Sub XmlWriterOverwritesLongerFileWholeWithBothPlugins()
-        WindowsApplication1.My.MyProject.Forms.Form1.xmlwbservice = Path.GetTempFileName()
-        File.WriteAllText(WindowsApplication1.My.MyProject.Forms.Form1.xmlwbservice, New String("x"c, 5000))
+        Dim form = WindowsApplication1.My.MyProject.Forms.Form1
+        form.xmlwbservice = Path.GetTempFileName()
+        File.WriteAllText(form.xmlwbservice, New String("x"c, 5000))
 
         WindowsApplication1.XMLwriter.Main()
 
-        Dim plugins = XDocument.Load(WindowsApplication1.My.MyProject.Forms.Form1.xmlwbservice).Descendants("Plugin")
+        Dim plugins = XDocument.Load(form.xmlwbservice).Descendants("Plugin")
         Assert.That(plugins.Select(Function(p) p.@Series & " " & p.@Folder),
                     [Is].EqualTo({"1 WBGeneralPlugin", "3 WBDualPenPlugin"}))
     End Sub
